@@ -63,4 +63,31 @@ Partial Class MainForm
     Friend WithEvents txtSharhUpload As TextBox
     Public WithEvents Button2 As Button
     Friend WithEvents lblFileName As Label
+    Friend WithEvents picPaste As PictureBox
+    Friend WithEvents picCopy As PictureBox
+    Friend WithEvents lblError As Label
+    Friend WithEvents lblDpiForm As Label
+    Friend WithEvents btnDownLoadFileRemote As Button
+    Friend WithEvents btnSendToHost As Button
+    Friend WithEvents lblPCNumber As TextBox
+    Friend WithEvents btnShowPopup As Button
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents chClipboard As CheckBox
+    Friend WithEvents Button3 As Button
+    Friend WithEvents Button4 As Button
+    Friend WithEvents picRefreshConnection As PictureBox
+    Friend WithEvents lstConnection As ListBox
+    Friend WithEvents lblDpi As Label
+    Friend WithEvents picRefresh As PictureBox
+    Friend WithEvents pnLastDownload As Panel
+    Friend WithEvents txtSharheDownLoad As TextBox
+    Friend WithEvents btnLastFile As Button
+    Friend WithEvents txtPass As TextBox
+    Friend WithEvents timClipBoard As Timer
+    Friend WithEvents timStartAuto As Timer
+    Friend WithEvents timRefresh As Timer
+    Friend WithEvents timGetDpi As Timer
+    Friend WithEvents timpopup As Timer
+    Friend WithEvents NotifyIcon1 As NotifyIcon
 End Class
