@@ -69,7 +69,7 @@ Partial Class MainForm
     Friend WithEvents lblDpiForm As Label
     Friend WithEvents btnDownLoadFileRemote As Button
     Friend WithEvents btnSendToHost As Button
-    Friend WithEvents lblPCNumber As TextBox
+    Friend WithEvents txtPCNumber As TextBox
     Friend WithEvents btnShowPopup As Button
     Friend WithEvents PictureBox1 As PictureBox
     Friend WithEvents PictureBox2 As PictureBox

@@ -31,7 +31,7 @@ Partial Class MainForm
         Me.lblDpiForm = New System.Windows.Forms.Label()
         Me.btnDownLoadFileRemote = New System.Windows.Forms.Button()
         Me.btnSendToHost = New System.Windows.Forms.Button()
-        Me.lblPCNumber = New System.Windows.Forms.TextBox()
+        Me.txtPCNumber = New System.Windows.Forms.TextBox()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.rbQualityHigh = New System.Windows.Forms.RadioButton()
@@ -140,7 +140,7 @@ Partial Class MainForm
         Me.panelHost.Controls.Add(Me.lblDpiForm)
         Me.panelHost.Controls.Add(Me.btnDownLoadFileRemote)
         Me.panelHost.Controls.Add(Me.btnSendToHost)
-        Me.panelHost.Controls.Add(Me.lblPCNumber)
+        Me.panelHost.Controls.Add(Me.txtPCNumber)
         Me.panelHost.Controls.Add(Me.Label4)
         Me.panelHost.Controls.Add(Me.Label1)
         Me.panelHost.Controls.Add(Me.rbQualityHigh)
@@ -224,14 +224,14 @@ Partial Class MainForm
         Me.btnSendToHost.Text = "ارسال فایل به ریموت"
         Me.btnSendToHost.UseVisualStyleBackColor = False
         '
-        'lblPCNumber
+        'txtPCNumber
         '
-        Me.lblPCNumber.Location = New System.Drawing.Point(237, 43)
-        Me.lblPCNumber.Name = "lblPCNumber"
-        Me.lblPCNumber.ReadOnly = True
-        Me.lblPCNumber.Size = New System.Drawing.Size(48, 21)
-        Me.lblPCNumber.TabIndex = 18
-        Me.lblPCNumber.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.txtPCNumber.Location = New System.Drawing.Point(237, 43)
+        Me.txtPCNumber.Name = "txtPCNumber"
+        Me.txtPCNumber.ReadOnly = True
+        Me.txtPCNumber.Size = New System.Drawing.Size(48, 21)
+        Me.txtPCNumber.TabIndex = 18
+        Me.txtPCNumber.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label4
         '
